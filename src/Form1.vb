@@ -7,7 +7,7 @@ Imports System.Web
 
 Public Class Form1
     Dim mikaexecuted As Boolean = False
-    Dim host As String = "http://ranking.example/mikaranking/mikaranking.php?"
+    Dim host As String = My.Settings.host
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles mikatype起動.Click
         If mikaexecuted Then
             MessageBox.Show("既にMikatypeが起動しています。")

@@ -358,15 +358,12 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("http://ranking.example/mikaranking/mikaranking.php?")> _
-        Public Property host() As String
+        Public ReadOnly Property host() As String
             Get
                 Return CType(Me("host"), String)
             End Get
-            Set(value As String)
-                Me("host") = value
-            End Set
         End Property
     End Class
 End Namespace
