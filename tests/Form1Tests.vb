@@ -19,9 +19,7 @@ Public Class Form1Tests
         listening.Start()
         Directory.CreateDirectory(folder)
         Directory.SetCurrentDirectory(folder)
-        For Each setting As System.Configuration.SettingsProperty In My.Settings.Properties
-            My.Settings(setting.Name) = Convert.ChangeType(setting.DefaultValue, setting.PropertyType)
-        Next
+        My.Settings.Reload()
         My.Settings("host") = "http://127.0.0.1:" & CType(server.LocalEndpoint, IPEndPoint).Port & "/mikaranking/mikaranking.php?"
         f = New Form1
         f.Show()
@@ -99,7 +97,12 @@ Public Class Form1Tests
             Assert.True(g.日本語履歴.Checked)
             Assert.True(g.指定した年以降.Checked)
             Assert.False(g.全ての年.Checked)
+            Assert.Equal({"5", "2015"}, {g.前後.Text, g.入学年度.Text})
         End Using
+        For Each setting As System.Configuration.SettingsProperty In My.Settings.Properties
+            My.Settings(setting.Name) = Convert.ChangeType(setting.DefaultValue, setting.PropertyType)
+        Next
+        My.Settings.Save()
     End Sub
 
     <Fact>
