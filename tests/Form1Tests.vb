@@ -38,7 +38,8 @@ Public Class Form1Tests
                     stream.Write(answer, 0, answer.Length)
                 End Using
             Loop
-        Catch ex As SocketException
+        Catch ex As Exception When TypeOf ex Is SocketException OrElse TypeOf ex Is ObjectDisposedException
+            'the test has stopped the listener
         End Try
     End Sub
 
@@ -114,7 +115,7 @@ Public Class Form1Tests
         lines(10) = "1234,00:05:30,2015/07/14"
         lines(18) = "987,01:02:03,2015/07/15"
         File.WriteAllLines("mikatype.sei", lines, Encoding.GetEncoding("Shift_JIS"))
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "mikatype.exe"), "mikatype.exe")
+        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(Form1).Assembly.Location), "mikatype.exe"), "mikatype.exe")
         f.id.Text = "15k1234"
         f.pno.Text = "42"
         f.hname.Text = "たろう"
