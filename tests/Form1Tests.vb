@@ -100,6 +100,7 @@ Public Class Form1Tests
             Assert.False(g.全ての年.Checked)
             Assert.Equal({"5", "2015"}, {g.前後.Text, g.入学年度.Text})
         End Using
+        'the other tests start from the defaults
         For Each setting As System.Configuration.SettingsProperty In My.Settings.Properties
             My.Settings(setting.Name) = Convert.ChangeType(setting.DefaultValue, setting.PropertyType)
         Next
@@ -121,6 +122,7 @@ Public Class Form1Tests
         f.hname.Text = "たろう"
         f.mikatype起動.PerformClick()
         Assert.False(f.mikatype起動.Enabled)
+        'the stand-in runs until its window is closed: end it
         Threading.Thread.Sleep(2000)
         Process.Start("pkill", "-f mikatype.exe").WaitForExit()
         Assert.Equal("id=15k1234&pno=42&hname=" & Uri.EscapeDataString("たろう") &
