@@ -32,6 +32,7 @@ Public Class Form1
 
     Private Sub p_Exited(sender As Object, e As EventArgs)
 
+        CType(sender, Process).Dispose()
         mikaexecuted = False
         mikatype起動.Enabled = True
         updatedata()
