@@ -29,7 +29,7 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label()
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.成績更新 = New System.Windows.Forms.Button()
+        Me.ハンドル名変更 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Button5 = New System.Windows.Forms.Button()
@@ -143,15 +143,15 @@ Partial Class Form1
         Me.Label3.Text = "パスナンバー"
         Me.ToolTip1.SetToolTip(Me.Label3, resources.GetString("Label3.ToolTip"))
         '
-        '成績更新
+        'ハンドル名変更
         '
-        Me.成績更新.Location = New System.Drawing.Point(1034, 77)
-        Me.成績更新.Name = "成績更新"
-        Me.成績更新.Size = New System.Drawing.Size(134, 30)
-        Me.成績更新.TabIndex = 8
-        Me.成績更新.Text = "ハンドル名変更"
-        Me.ToolTip1.SetToolTip(Me.成績更新, "このボタンをクリックすると、ハンドル名を変更することができます。")
-        Me.成績更新.UseVisualStyleBackColor = True
+        Me.ハンドル名変更.Location = New System.Drawing.Point(1034, 77)
+        Me.ハンドル名変更.Name = "ハンドル名変更"
+        Me.ハンドル名変更.Size = New System.Drawing.Size(134, 30)
+        Me.ハンドル名変更.TabIndex = 8
+        Me.ハンドル名変更.Text = "ハンドル名変更"
+        Me.ToolTip1.SetToolTip(Me.ハンドル名変更, "このボタンをクリックすると、ハンドル名を変更することができます。")
+        Me.ハンドル名変更.UseVisualStyleBackColor = True
         '
         'Button3
         '
@@ -796,7 +796,7 @@ Partial Class Form1
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Label10)
-        Me.Controls.Add(Me.成績更新)
+        Me.Controls.Add(Me.ハンドル名変更)
         Me.Controls.Add(Me.pno)
         Me.Controls.Add(Me.WebBrowser1)
         Me.Controls.Add(Me.Label2)
@@ -828,7 +828,7 @@ Partial Class Form1
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents pno As System.Windows.Forms.TextBox
-    Friend WithEvents 成績更新 As System.Windows.Forms.Button
+    Friend WithEvents ハンドル名変更 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents 法 As System.Windows.Forms.CheckBox
     Friend WithEvents 文 As System.Windows.Forms.CheckBox

@@ -79,7 +79,7 @@ Public Class Form1
         WebBrowser1.Navigate(baseurl + param)
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles 成績更新.Click
+    Private Sub ハンドル名変更_Click(sender As Object, e As EventArgs) Handles ハンドル名変更.Click
         pno.Text = Val(pno.Text)
         Dim baseurl As String = host
         Dim param As String = "id=" + Uri.EscapeDataString(id.Text)

@@ -158,7 +158,7 @@ Public Class Form1Tests
         f.id.Text = "15k1234"
         f.pno.Text = "42"
         f.hname.Text = "はなこ"
-        f.成績更新.PerformClick()
+        f.ハンドル名変更.PerformClick()
         Assert.Equal("id=15k1234&pno=42&hname=" & Uri.EscapeDataString("はなこ") & "&changehname", NextRequest())
     End Sub
 
