@@ -55,8 +55,8 @@ Partial Class Form1
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.英単語順位 = New System.Windows.Forms.CheckBox()
-        Me.英単語履歴 = New System.Windows.Forms.CheckBox()
         Me.日本語順位 = New System.Windows.Forms.CheckBox()
+        Me.英単語履歴 = New System.Windows.Forms.CheckBox()
         Me.日本語履歴 = New System.Windows.Forms.CheckBox()
         Me.上位 = New System.Windows.Forms.TextBox()
         Me.全て表示 = New System.Windows.Forms.CheckBox()
@@ -378,8 +378,8 @@ Partial Class Form1
         'GroupBox4
         '
         Me.GroupBox4.Controls.Add(Me.英単語順位)
-        Me.GroupBox4.Controls.Add(Me.英単語履歴)
         Me.GroupBox4.Controls.Add(Me.日本語順位)
+        Me.GroupBox4.Controls.Add(Me.英単語履歴)
         Me.GroupBox4.Controls.Add(Me.日本語履歴)
         Me.GroupBox4.Controls.Add(Me.Button11)
         Me.GroupBox4.Controls.Add(Me.Button3)
@@ -438,29 +438,29 @@ Partial Class Form1
         Me.英単語順位.Text = "英単語順位"
         Me.英単語順位.UseVisualStyleBackColor = True
         '
-        '英単語履歴
-        '
-        Me.英単語履歴.AutoSize = True
-        Me.英単語履歴.Checked = My.MySettings.Default.s2
-        Me.英単語履歴.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "s2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.英単語履歴.Location = New System.Drawing.Point(135, 21)
-        Me.英単語履歴.Name = "英単語履歴"
-        Me.英単語履歴.Size = New System.Drawing.Size(115, 19)
-        Me.英単語履歴.TabIndex = 51
-        Me.英単語履歴.Text = "ローマ字順位"
-        Me.英単語履歴.UseVisualStyleBackColor = True
-        '
         '日本語順位
         '
         Me.日本語順位.AutoSize = True
-        Me.日本語順位.Checked = My.MySettings.Default.s3
-        Me.日本語順位.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "s3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.日本語順位.Location = New System.Drawing.Point(14, 55)
+        Me.日本語順位.Checked = My.MySettings.Default.s2
+        Me.日本語順位.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "s2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.日本語順位.Location = New System.Drawing.Point(135, 21)
         Me.日本語順位.Name = "日本語順位"
-        Me.日本語順位.Size = New System.Drawing.Size(104, 19)
-        Me.日本語順位.TabIndex = 50
-        Me.日本語順位.Text = "英単語履歴"
+        Me.日本語順位.Size = New System.Drawing.Size(115, 19)
+        Me.日本語順位.TabIndex = 51
+        Me.日本語順位.Text = "ローマ字順位"
         Me.日本語順位.UseVisualStyleBackColor = True
+        '
+        '英単語履歴
+        '
+        Me.英単語履歴.AutoSize = True
+        Me.英単語履歴.Checked = My.MySettings.Default.s3
+        Me.英単語履歴.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "s3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.英単語履歴.Location = New System.Drawing.Point(14, 55)
+        Me.英単語履歴.Name = "英単語履歴"
+        Me.英単語履歴.Size = New System.Drawing.Size(104, 19)
+        Me.英単語履歴.TabIndex = 50
+        Me.英単語履歴.Text = "英単語履歴"
+        Me.英単語履歴.UseVisualStyleBackColor = True
         '
         '日本語履歴
         '
@@ -861,8 +861,8 @@ Partial Class Form1
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents 英単語順位 As System.Windows.Forms.CheckBox
-    Friend WithEvents 日本語順位 As System.Windows.Forms.CheckBox
     Friend WithEvents 英単語履歴 As System.Windows.Forms.CheckBox
+    Friend WithEvents 日本語順位 As System.Windows.Forms.CheckBox
     Friend WithEvents 日本語履歴 As System.Windows.Forms.CheckBox
     Friend WithEvents Button9 As System.Windows.Forms.Button
     Friend WithEvents Button8 As System.Windows.Forms.Button

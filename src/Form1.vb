@@ -263,8 +263,8 @@ Public Class Form1
     Function calcsearchtype() As String
         Dim result As String = ""
         If (英単語順位.Checked) Then result += "&engrank"
-        If (英単語履歴.Checked) Then result += "&jprank"
-        If (日本語順位.Checked) Then result += "&englog"
+        If (日本語順位.Checked) Then result += "&jprank"
+        If (英単語履歴.Checked) Then result += "&englog"
         If (日本語履歴.Checked) Then result += "&jplog"
         Return result
     End Function
@@ -323,32 +323,32 @@ Public Class Form1
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         英単語順位.Checked = True
-        英単語履歴.Checked = False
         日本語順位.Checked = False
+        英単語履歴.Checked = False
         日本語履歴.Checked = False
         search()
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         英単語順位.Checked = False
-        英単語履歴.Checked = True
-        日本語順位.Checked = False
+        日本語順位.Checked = True
+        英単語履歴.Checked = False
         日本語履歴.Checked = False
         search()
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         英単語順位.Checked = False
-        英単語履歴.Checked = False
-        日本語順位.Checked = True
+        日本語順位.Checked = False
+        英単語履歴.Checked = True
         日本語履歴.Checked = False
         search()
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         英単語順位.Checked = False
-        英単語履歴.Checked = False
         日本語順位.Checked = False
+        英単語履歴.Checked = False
         日本語履歴.Checked = True
         search()
     End Sub

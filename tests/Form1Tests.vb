@@ -182,8 +182,8 @@ Public Class Form1Tests
 
     <Fact>
     Sub EachOneTargetButtonChecksAndSendsOnlyItsTarget()
-        Dim cases = {(f.Button9, f.英単語順位, "&engrank"), (f.Button8, f.英単語履歴, "&jprank"),
-                     (f.Button10, f.日本語順位, "&englog"), (f.Button11, f.日本語履歴, "&jplog")}
+        Dim cases = {(f.Button9, f.英単語順位, "&engrank"), (f.Button8, f.日本語順位, "&jprank"),
+                     (f.Button10, f.英単語履歴, "&englog"), (f.Button11, f.日本語履歴, "&jplog")}
         For Each c In cases
             c.Item1.PerformClick()
             Assert.EndsWith("&around=5" & c.Item3, NextRequest())
