@@ -8,7 +8,7 @@ Imports System.Web
 Public Class Form1
     Dim mikaexecuted As Boolean = False
     Dim host As String = My.Settings.host
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles mikatype起動.Click
+    Private Sub mikatype起動_Click(sender As Object, e As EventArgs) Handles mikatype起動.Click
         If mikaexecuted Then
             MessageBox.Show("既にMikatypeが起動しています。")
             Return
@@ -353,7 +353,7 @@ Public Class Form1
         search()
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles 新規登録.Click
+    Private Sub 新規登録_Click(sender As Object, e As EventArgs) Handles 新規登録.Click
         pno.Text = Val(pno.Text)
         Dim baseurl As String = host
         Dim param As String = "id=" + Uri.EscapeDataString(id.Text)
