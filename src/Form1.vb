@@ -59,7 +59,6 @@ Public Class Form1
         Next
         sr.Close()
 
-        Dim baseurl As String = host
         Dim param As String = "id=" + Uri.EscapeDataString(id.Text)
         param += "&pno=" + Uri.EscapeDataString(pno.Text)
         param += "&hname=" + Uri.EscapeDataString(hname.Text)
@@ -76,22 +75,20 @@ Public Class Form1
         param += calcrange()
         param += calcsearchtype()
 
-        WebBrowser1.Navigate(baseurl + param)
+        WebBrowser1.Navigate(host + param)
     End Sub
 
     Private Sub ハンドル名変更_Click(sender As Object, e As EventArgs) Handles ハンドル名変更.Click
         pno.Text = Val(pno.Text)
-        Dim baseurl As String = host
         Dim param As String = "id=" + Uri.EscapeDataString(id.Text)
         param += "&pno=" + Uri.EscapeDataString(pno.Text)
         param += "&hname=" + Uri.EscapeDataString(hname.Text)
         param += "&changehname"
-        WebBrowser1.Navigate(baseurl + param)
+        WebBrowser1.Navigate(host + param)
     End Sub
 
     Sub search()
         pno.Text = Val(pno.Text)
-        Dim baseurl As String = host
         Dim param As String = "id=" + Uri.EscapeDataString(id.Text)
         param += "&pno=" + Uri.EscapeDataString(pno.Text)
         param += calcfaculty()
@@ -99,7 +96,7 @@ Public Class Form1
         param += calcrange()
         param += calcsearchtype()
 
-        WebBrowser1.Navigate(baseurl + param)
+        WebBrowser1.Navigate(host + param)
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
@@ -355,14 +352,13 @@ Public Class Form1
 
     Private Sub 新規登録_Click(sender As Object, e As EventArgs) Handles 新規登録.Click
         pno.Text = Val(pno.Text)
-        Dim baseurl As String = host
         Dim param As String = "id=" + Uri.EscapeDataString(id.Text)
         param += "&pno=" + Uri.EscapeDataString(pno.Text)
         param += "&hname=" + Uri.EscapeDataString(hname.Text)
         param += "&register"
         Dim result As DialogResult = MessageBox.Show("新しいアカウントを新規登録します。よろしいですか？" & vbCrLf & "なお、パスナンバーに整数でない数字を入力した場合は整数に変換されます。", "アカウント新規登録確認", MessageBoxButtons.YesNo)
         If (result = Windows.Forms.DialogResult.Yes) Then
-            WebBrowser1.Navigate(baseurl + param)
+            WebBrowser1.Navigate(host + param)
         End If
     End Sub
 
