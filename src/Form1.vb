@@ -283,10 +283,10 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.y1 = 0
-        My.Settings.y2 = 0
-        My.Settings.y3 = 0
-        My.Settings.y4 = 0
+        My.Settings.y1 = False
+        My.Settings.y2 = False
+        My.Settings.y3 = False
+        My.Settings.y4 = False
         If 全ての年.Checked Then
             My.Settings.y1 = True
         ElseIf 指定した年.Checked Then
